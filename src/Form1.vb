@@ -12,9 +12,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        receitasBindingManager = Me.BindingContext(DsReceitas1, "Receitas")
         daCategorias.Fill(DsCategorias1)
         daReceitas.Fill(DsReceitas1)
-        receitasBindingManager = Me.BindingContext(DsReceitas1, "Receitas")
     End Sub
 
     Private Sub cbocategorias_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbocategorias.SelectedIndexChanged
